@@ -1,0 +1,69 @@
+Public Class SnapshotsTab
+    Private loc As Point
+    Private Sub BHome_Click(sender As Object, e As EventArgs) Handles BHome.Click, BHome.Click
+        Me.Close()
+    End Sub
+    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles TitlebarThing.MouseDown
+        If e.Button = MouseButtons.Left Then loc = e.Location
+    End Sub
+    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles TitlebarThing.MouseMove
+        If e.Button = MouseButtons.Left Then Me.Location += (e.Location) - loc
+    End Sub
+    Private Sub BMax_Click(sender As Object, e As EventArgs) Handles BMax.Click
+        If Me.WindowState = FormWindowState.Normal Then
+            Me.WindowState = FormWindowState.Maximized
+        Else
+            Me.WindowState = FormWindowState.Normal
+        End If
+    End Sub
+    Private Sub BHide_Click(sender As Object, e As EventArgs) Handles BHide.Click
+        Me.Hide()
+    End Sub
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+        If Form1.offlinemode = "false" Then
+            If My.Computer.FileSystem.FileExists("QualeVexsnapshot.exe") Then
+                My.Computer.FileSystem.DeleteFile("QualeVexsnapshot.exe")
+            End If
+            My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot.exe", "QualeVexsnapshot.exe")
+            If My.Computer.FileSystem.FileExists("QualeVexsnapshot.exe") Then
+                Process.Start("QualeVexsnapshot.exe")
+            Else
+                My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot.exe", "QualeVexsnapshot.exe")
+            End If
+        Else
+            MsgBox("please restart the Launcher to disable offlinemode")
+        End If
+    End Sub
+
+    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
+        If Form1.offlinemode = "false" Then
+            If My.Computer.FileSystem.FileExists("QualeVexsnapshot2.exe") Then
+                My.Computer.FileSystem.DeleteFile("QualeVexsnapshot2.exe")
+            End If
+            My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot2.exe", "QualeVexsnapshot2.exe")
+            If My.Computer.FileSystem.FileExists("QualeVexsnapshot2.exe") Then
+                Process.Start("QualeVexsnapshot2.exe")
+            Else
+                My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot2.exe", "QualeVexsnapshot2.exe")
+            End If
+        Else
+            MsgBox("please restart the Launcher to disable offlinemode")
+        End If
+    End Sub
+
+    Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
+        If Form1.offlinemode = "false" Then
+            If My.Computer.FileSystem.FileExists("QualeVexsnapshot3.exe") Then
+                My.Computer.FileSystem.DeleteFile("QualeVexsnapshot3.exe")
+            End If
+            My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot3.exe", "QualeVexsnapshot3.exe")
+            If My.Computer.FileSystem.FileExists("QualeVexsnapshot3.exe") Then
+                Process.Start("QualeVexsnapshot3.exe")
+            Else
+                My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot3.exe", "QualeVexsnapshot3.exe")
+            End If
+        Else
+            MsgBox("please restart the Launcher to disable offlinemode")
+        End If
+    End Sub
+End Class
