@@ -234,7 +234,7 @@ Public Class Form2
         FL.Show()
     End Sub
 
-    Private Sub Button8_Click(sender As Object, e As EventArgs)
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         SnapshotsTab.Show()
     End Sub
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click

@@ -20,7 +20,7 @@ Public Class SnapshotsTab
         Me.Hide()
     End Sub
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
-        If Form1.offlinemode = "false" Then
+        If Form2.offlinemode = "false" Then
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot.exe") Then
                 My.Computer.FileSystem.DeleteFile("QualeVexsnapshot.exe")
             End If
@@ -36,7 +36,7 @@ Public Class SnapshotsTab
     End Sub
 
     Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
-        If Form1.offlinemode = "false" Then
+        If Form2.offlinemode = "false" Then
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot2.exe") Then
                 My.Computer.FileSystem.DeleteFile("QualeVexsnapshot2.exe")
             End If
@@ -52,7 +52,7 @@ Public Class SnapshotsTab
     End Sub
 
     Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
-        If Form1.offlinemode = "false" Then
+        If Form2.offlinemode = "false" Then
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot3.exe") Then
                 My.Computer.FileSystem.DeleteFile("QualeVexsnapshot3.exe")
             End If
