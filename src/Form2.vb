@@ -24,8 +24,8 @@ Public Class Form2
         End If
 
         Try
-            If My.Computer.Network.Ping("www.google.com") Then
-                Dim request As HttpWebRequest = WebRequest.Create("https://updates.example/changelog.txt")
+            If My.Computer.Network.Ping(My.Settings.PingHost) Then
+                Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "changelog.txt")
                 Dim response As HttpWebResponse = request.GetResponse
                 Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                 Dim newstext As String = sr.ReadToEnd()
@@ -52,7 +52,7 @@ Public Class Form2
             Else
                 If offlinemode = "false" Then
                     'Launcher Updater
-                    Dim krajisec As HttpWebRequest = WebRequest.Create("https://updates.example/LauncherVersion.txt")
+                    Dim krajisec As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "LauncherVersion.txt")
                     Dim charlres As HttpWebResponse = krajisec.GetResponse
                     Dim titteormegane As StreamReader = New StreamReader(charlres.GetResponseStream())
                     Dim titteormeganeans As String = titteormegane.ReadToEnd()
@@ -68,11 +68,11 @@ Public Class Form2
                                 If My.Computer.FileSystem.FileExists("Updater.exe") Then
                                     Process.Start("Updater.exe")
                                 Else
-                                    My.Computer.Network.DownloadFile("https://downloads.example/Updater.exe", "Updater.exe")
+                                    My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "Updater.exe", "Updater.exe")
                                     If File.Exists("Updater.exe") = True Then
                                         Process.Start("Updater.exe")
                                     Else
-                                        My.Computer.Network.DownloadFile("https://downloads.example/Updater.exe", "Updater.exe")
+                                        My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "Updater.exe", "Updater.exe")
                                     End If
                                     Dim title2 As String = "Done! Updated to" + titteormeganeans + "!"
                                     MsgBox(title2)
@@ -93,7 +93,7 @@ Public Class Form2
                     uwu.Close()
                 End If
             End If
-            Dim request As HttpWebRequest = WebRequest.Create("https://updates.example/Version.txt")
+            Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "Version.txt")
             Dim response As HttpWebResponse = request.GetResponse
             Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
             Dim charles As String = sr.ReadToEnd()
@@ -134,7 +134,7 @@ Public Class Form2
         If File.Exists("QualeVex.exe") = True Then
             Process.Start("QualeVex.exe")
         ElseIf offlinemode = "false" Then
-            My.Computer.Network.DownloadFile("https://downloads.example/QualeVex.exe", "QualeVex.exe")
+            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "QualeVex.exe", "QualeVex.exe")
         Else
             MsgBox("You have Offlinemode enabled and you don't have QualeVex downloaded and is unable to download!")
         End If
@@ -149,7 +149,7 @@ Public Class Form2
                 uwu.Close()
             End If
             If offlinemode = "false" Then
-                Dim request As HttpWebRequest = WebRequest.Create("https://updates.example/Version.txt")
+                Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "Version.txt")
                 Dim response As HttpWebResponse = request.GetResponse
                 Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                 Dim charles As String = sr.ReadToEnd()
@@ -164,7 +164,7 @@ Public Class Form2
                             If (My.Computer.FileSystem.FileExists("version.txt")) Then
                                 My.Computer.FileSystem.DeleteFile("version.txt")
                             End If
-                            My.Computer.Network.DownloadFile("https://downloads.example/QualeVex.exe", "QualeVex.exe")
+                            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "QualeVex.exe", "QualeVex.exe")
                             MsgBox("your QualeVex has been updated To the latest version!")
                             LVerNot.Visible = False
                         End If
@@ -202,7 +202,7 @@ Public Class Form2
             reader14.Close()
         End If
         If offlinemode = "false" Then
-            Dim krajisec As HttpWebRequest = WebRequest.Create("https://updates.example/LauncherVersion.txt")
+            Dim krajisec As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "LauncherVersion.txt")
             Dim charlres As HttpWebResponse = krajisec.GetResponse
             Dim titteormegane As StreamReader = New StreamReader(charlres.GetResponseStream())
             Dim titteormeganeans As String = titteormegane.ReadToEnd()
@@ -217,11 +217,11 @@ Public Class Form2
                         If (My.Computer.FileSystem.FileExists("Updater.exe")) Then
                             My.Computer.FileSystem.DeleteFile("Updater.exe")
                         End If
-                        My.Computer.Network.DownloadFile("https://downloads.example/Updater.exe", "Updater.exe")
+                        My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "Updater.exe", "Updater.exe")
                         If File.Exists("Updater.exe") = True Then
                             Process.Start("Updater.exe")
                         Else
-                            My.Computer.Network.DownloadFile("https://downloads.example/Updater.exe", "Updater.exe")
+                            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "Updater.exe", "Updater.exe")
                         End If
                         Me.Close()
                     End If

@@ -24,11 +24,11 @@ Public Class SnapshotsTab
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot.exe") Then
                 My.Computer.FileSystem.DeleteFile("QualeVexsnapshot.exe")
             End If
-            My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot.exe", "QualeVexsnapshot.exe")
+            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot.exe", "QualeVexsnapshot.exe")
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot.exe") Then
                 Process.Start("QualeVexsnapshot.exe")
             Else
-                My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot.exe", "QualeVexsnapshot.exe")
+                My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot.exe", "QualeVexsnapshot.exe")
             End If
         Else
             MsgBox("please restart the Launcher to disable offlinemode")
@@ -40,11 +40,11 @@ Public Class SnapshotsTab
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot2.exe") Then
                 My.Computer.FileSystem.DeleteFile("QualeVexsnapshot2.exe")
             End If
-            My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot2.exe", "QualeVexsnapshot2.exe")
+            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot2.exe", "QualeVexsnapshot2.exe")
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot2.exe") Then
                 Process.Start("QualeVexsnapshot2.exe")
             Else
-                My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot2.exe", "QualeVexsnapshot2.exe")
+                My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot2.exe", "QualeVexsnapshot2.exe")
             End If
         Else
             MsgBox("please restart the Launcher to disable offlinemode")
@@ -56,11 +56,11 @@ Public Class SnapshotsTab
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot3.exe") Then
                 My.Computer.FileSystem.DeleteFile("QualeVexsnapshot3.exe")
             End If
-            My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot3.exe", "QualeVexsnapshot3.exe")
+            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot3.exe", "QualeVexsnapshot3.exe")
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot3.exe") Then
                 Process.Start("QualeVexsnapshot3.exe")
             Else
-                My.Computer.Network.DownloadFile("https://downloads.example/store/QualeVexsnapshot3.exe", "QualeVexsnapshot3.exe")
+                My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot3.exe", "QualeVexsnapshot3.exe")
             End If
         Else
             MsgBox("please restart the Launcher to disable offlinemode")
