@@ -29,6 +29,7 @@ Public Class Form2
                 Dim response As HttpWebResponse = request.GetResponse
                 Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                 Dim newstext As String = sr.ReadToEnd()
+                sr.Close()
                 RichTextBox1.Text = RichTextBox1.Text + newstext
                 offlinemode = "false"
             Else
@@ -56,6 +57,7 @@ Public Class Form2
                     Dim charlres As HttpWebResponse = krajisec.GetResponse
                     Dim titteormegane As StreamReader = New StreamReader(charlres.GetResponseStream())
                     Dim titteormeganeans As String = titteormegane.ReadToEnd()
+                    titteormegane.Close()
 
                     Select Case Lversion
                         Case ""
@@ -97,6 +99,7 @@ Public Class Form2
             Dim response As HttpWebResponse = request.GetResponse
             Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
             Dim charles As String = sr.ReadToEnd()
+            sr.Close()
             Select Case titsinechartle
                 Case ""
 
@@ -153,6 +156,7 @@ Public Class Form2
                 Dim response As HttpWebResponse = request.GetResponse
                 Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                 Dim charles As String = sr.ReadToEnd()
+                sr.Close()
                 Select Case titsinechartle
                     Case ""
 
@@ -206,6 +210,7 @@ Public Class Form2
             Dim charlres As HttpWebResponse = krajisec.GetResponse
             Dim titteormegane As StreamReader = New StreamReader(charlres.GetResponseStream())
             Dim titteormeganeans As String = titteormegane.ReadToEnd()
+            titteormegane.Close()
 
             Select Case Lversion
                 Case ""
