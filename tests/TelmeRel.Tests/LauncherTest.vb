@@ -17,6 +17,12 @@ Public MustInherit Class LauncherTest
     Protected Answer As String
     ''' <summary>Steps run by the stepper, one a tick, while no box is open.</summary>
     Protected Steps As Queue(Of Action)
+    Private servedFolder As String
+    Private server As Process
+    Private Declare Function open Lib "libc" (path As String, flags As Integer, mode As Integer) As Integer
+    Private Declare Function dup Lib "libc" (fd As Integer) As Integer
+    Private Declare Function dup2 Lib "libc" (fd As Integer, fd2 As Integer) As Integer
+    Private Declare Function close Lib "libc" (fd As Integer) As Integer
 
     Friend Shared ReadOnly Property Forms As Global.TelmeRel.My.MyProject.MyForms
         Get
@@ -33,6 +39,9 @@ Public MustInherit Class LauncherTest
         Said = New List(Of String)
         Answer = ""
         Steps = New Queue(Of Action)
+        servedFolder = folder & ".served"
+        Directory.CreateDirectory(servedFolder)
+        Settings("PingHost") = "offline.invalid"
         Answerer = New Timer With {.Interval = 50, .Enabled = True}
         Stepper = New Timer With {.Interval = 200, .Enabled = True}
     End Sub
@@ -49,8 +58,12 @@ Public MustInherit Class LauncherTest
         Forms.SnapshotsTab = Nothing
         Answerer.Dispose()
         Stepper.Dispose()
+        server?.Kill()
+        server = Nothing
+        Settings.Reload()
         Environment.CurrentDirectory = home
         Directory.Delete(folder, True)
+        Directory.Delete(servedFolder, True)
     End Sub
 
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
@@ -72,11 +85,88 @@ Public MustInherit Class LauncherTest
         End If
     End Sub
 
+    Friend Shared ReadOnly Property Settings As Global.TelmeRel.My.MySettings
+        Get
+            Return Global.TelmeRel.My.MySettings.Default
+        End Get
+    End Property
+
+    ''' <summary>Starts the stand-in update server, Python's http.server, on 127.0.0.1 over a folder
+    ''' that holds the stand-in game under its served names, and points the launcher's ping host and
+    ''' server settings there.</summary>
+    Protected Sub GoOnline()
+        Directory.CreateDirectory(Path.Combine(servedFolder, "store"))
+        For Each name In {"QualeVex.exe", "Updater.exe", "store/QualeVexsnapshot.exe", "store/QualeVexsnapshot2.exe", "store/QualeVexsnapshot3.exe"}
+            File.Copy(Path.Combine(TestContext.CurrentContext.TestDirectory, "QualeVex.exe"), Path.Combine(servedFolder, name))
+        Next
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        server = Process.Start(New ProcessStartInfo("python3", $"-m http.server {port} -p HTTP/1.1 --bind 127.0.0.1 --directory ""{servedFolder}""") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Assert.That(Settled(Function() Listening(port), 10000), "the stand-in update server did not start")
+        Settings("PingHost") = "127.0.0.1"
+        Settings("UpdateServer") = $"http://127.0.0.1:{port}/"
+        Settings("DownloadServer") = $"http://127.0.0.1:{port}/"
+    End Sub
+
+    Private Shared Function Listening(port As Integer) As Boolean
+        Try
+            Using client As New Net.Sockets.TcpClient("127.0.0.1", port)
+                Return True
+            End Using
+        Catch refused As Net.Sockets.SocketException
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>Puts a text file on the update server.</summary>
+    Protected Sub Serve(name As String, content As String)
+        File.WriteAllText(Path.Combine(servedFolder, name), content)
+    End Sub
+
+    ''' <summary>The bytes of a file that the update server serves.</summary>
+    Protected Function Served(name As String) As Byte()
+        Return File.ReadAllBytes(Path.Combine(servedFolder, name))
+    End Function
+
+    ''' <summary>Runs a step and tells whether the stand-in game then printed that it was started
+    ''' under the given name. The programs the launcher starts write to this process's standard
+    ''' output, which goes to a file meanwhile.</summary>
+    Protected Shared Function Started(name As String, stepToRun As Action) As Boolean
+        Dim log = Path.GetTempFileName()
+        Dim saved = dup(1)
+        Dim capture = open(log, 1 Or 512, 0)
+        dup2(capture, 1)
+        close(capture)
+        Try
+            stepToRun()
+            Settled(Function() File.ReadAllText(log).Contains("Started " & name), 30000)
+        Finally
+            dup2(saved, 1)
+            close(saved)
+        End Try
+        Dim said = File.ReadAllText(log)
+        File.Delete(log)
+        Return said.Contains("Started " & name)
+    End Function
+
     ''' <summary>Shows the launcher's main window as its default instance and lets it settle.</summary>
     Friend Shared Function Start() As Global.TelmeRel.Form2
         Forms.Form2.Show()
         Application.DoEvents()
         Return Forms.Form2
+    End Function
+
+    ''' <summary>Waits, handling the window's events, until done says so or the time is up.</summary>
+    Protected Shared Function Settled(done As Func(Of Boolean), Optional milliseconds As Integer = 2000) As Boolean
+        Dim clock = Stopwatch.StartNew()
+        While Not done() AndAlso clock.ElapsedMilliseconds < milliseconds
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Return done()
     End Function
 
     ''' <summary>Raises a control's protected event method, such as OnClick or OnMouseEnter.</summary>

@@ -41,14 +41,4 @@ Public Class WindowTests
         Raise(close, "OnClick", EventArgs.Empty)
         Assert.That(window.IsDisposed)
     End Sub
-
-    ''' <summary>Waits up to two seconds for the window manager to carry out a change.</summary>
-    Private Shared Function Settled(done As Func(Of Boolean)) As Boolean
-        Dim clock = Stopwatch.StartNew()
-        While Not done() AndAlso clock.ElapsedMilliseconds < 2000
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        End While
-        Return done()
-    End Function
 End Class

@@ -1,0 +1,87 @@
+''' <summary>The jobs that need the update server, against one that the test serves on 127.0.0.1.</summary>
+Public Class OnlineTests
+    Inherits LauncherTest
+
+    <SetUp>
+    Public Sub ServeTheUpdates()
+        GoOnline()
+        Serve("changelog.txt", "QualeVex 1.0: news")
+        Serve("LauncherVersion.txt", "0.1.0")
+        Serve("Version.txt", "1.0")
+    End Sub
+
+    <Test>
+    Public Sub Start_Online_AppendsTheServedChangelogToTheNews()
+        Dim main = Start()
+        Assert.That(main.offlinemode, [Is].EqualTo("false"))
+        Assert.That(main.RichTextBox1.Text, Does.EndWith("QualeVex 1.0: news"))
+        Assert.That(Said, [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub Start_WithAnOlderLauncher_DownloadsAndStartsTheUpdater_AndCloses()
+        File.WriteAllText("LauncherVersion.txt", "0.0.9")
+        Dim main = Forms.Form2
+        Assert.That(Started("Updater.exe", Sub() main.Show()))
+        Assert.That(Said, [Is].EqualTo({"There Is a new update for the Launcher (0.1.0 is out NOW!! )", "Done! Updated to0.1.0!"}))
+        Assert.That(File.ReadAllBytes("Updater.exe"), [Is].EqualTo(Served("Updater.exe")))
+        Assert.That(main.IsDisposed)
+    End Sub
+
+    <Test>
+    Public Sub UpdateLauncher_SaysLatest_OrStartsTheNewUpdaterAndCloses()
+        Dim main = Start()
+        main.Button6.PerformClick()
+        Assert.That(Said.Last(), [Is].EqualTo("Your Launcher is on it's LatestVersion!"))
+        Serve("LauncherVersion.txt", "0.2.0")
+        File.WriteAllText("Updater.exe", "old")
+        Assert.That(Started("Updater.exe", Sub() main.Button6.PerformClick()))
+        Assert.That(File.ReadAllBytes("Updater.exe"), [Is].EqualTo(Served("Updater.exe")))
+        Assert.That(main.IsDisposed)
+    End Sub
+
+    <Test>
+    Public Sub Start_WithAnOlderGame_ShowsOutdated()
+        File.WriteAllText("QualeVex.exe", "")
+        File.WriteAllText("version.txt", "0.9")
+        Assert.That(Start().LVerNot.Visible)
+        Forms.Form2.Close()
+        File.WriteAllText("version.txt", "1.0")
+        Assert.That(Start().LVerNot.Visible, [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub Play_DownloadsTheMissingGame_ThenStartsIt()
+        Dim main = Start()
+        main.Button1.PerformClick()
+        Assert.That(File.ReadAllBytes("QualeVex.exe"), [Is].EqualTo(Served("QualeVex.exe")))
+        Assert.That(Started("QualeVex.exe", Sub() main.Button1.PerformClick()))
+    End Sub
+
+    <Test>
+    Public Sub UpdateQualeVex_SaysUpToDate_OrReplacesAnOlderGame()
+        File.WriteAllText("QualeVex.exe", "old")
+        File.WriteAllText("version.txt", "1.0")
+        Dim main = Start()
+        main.Button4.PerformClick()
+        Assert.That(Said.Last(), [Is].EqualTo("You're uptodate!"))
+        File.WriteAllText("version.txt", "0.9")
+        main.LVerNot.Visible = True
+        main.Button4.PerformClick()
+        Assert.That(Said.Last(), [Is].EqualTo("your QualeVex has been updated To the latest version!"))
+        Assert.That(File.ReadAllBytes("QualeVex.exe"), [Is].EqualTo(Served("QualeVex.exe")))
+        Assert.That(File.Exists("version.txt"), [Is].False)
+        Assert.That(main.LVerNot.Visible, [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub Snapshots_EachLabelDownloadsAndStartsItsSnapshot()
+        Start().Button8.PerformClick()
+        Dim snapshots = Forms.SnapshotsTab
+        File.WriteAllText("QualeVexsnapshot.exe", "old")
+        For Each pair In {(snapshots.Label1, "QualeVexsnapshot.exe"), (snapshots.Label2, "QualeVexsnapshot2.exe"), (snapshots.Label3, "QualeVexsnapshot3.exe")}
+            Assert.That(Started(pair.Item2, Sub() Raise(pair.Item1, "OnClick", EventArgs.Empty)), pair.Item2)
+            Assert.That(File.ReadAllBytes(pair.Item2), [Is].EqualTo(Served("store/" & pair.Item2)))
+        Next
+    End Sub
+End Class
