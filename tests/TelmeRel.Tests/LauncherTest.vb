@@ -39,8 +39,6 @@ Public MustInherit Class LauncherTest
         Said = New List(Of String)
         Answer = ""
         Steps = New Queue(Of Action)
-        servedFolder = folder & ".served"
-        Directory.CreateDirectory(servedFolder)
         Settings("PingHost") = "offline.invalid"
         Answerer = New Timer With {.Interval = 50, .Enabled = True}
         Stepper = New Timer With {.Interval = 200, .Enabled = True}
@@ -58,12 +56,14 @@ Public MustInherit Class LauncherTest
         Forms.SnapshotsTab = Nothing
         Answerer.Dispose()
         Stepper.Dispose()
-        server?.Kill()
-        server = Nothing
+        If server IsNot Nothing Then
+            server.Kill()
+            server = Nothing
+            Directory.Delete(servedFolder, True)
+        End If
         Settings.Reload()
         Environment.CurrentDirectory = home
         Directory.Delete(folder, True)
-        Directory.Delete(servedFolder, True)
     End Sub
 
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
@@ -95,6 +95,7 @@ Public MustInherit Class LauncherTest
     ''' that holds the stand-in game under its served names, and points the launcher's ping host and
     ''' server settings there.</summary>
     Protected Sub GoOnline()
+        servedFolder = folder & ".served"
         Directory.CreateDirectory(Path.Combine(servedFolder, "store"))
         For Each name In {"QualeVex.exe", "Updater.exe", "store/QualeVexsnapshot.exe", "store/QualeVexsnapshot2.exe", "store/QualeVexsnapshot3.exe"}
             File.Copy(Path.Combine(TestContext.CurrentContext.TestDirectory, "QualeVex.exe"), Path.Combine(servedFolder, name))
@@ -142,14 +143,12 @@ Public MustInherit Class LauncherTest
         close(capture)
         Try
             stepToRun()
-            Settled(Function() File.ReadAllText(log).Contains("Started " & name), 30000)
+            Return Settled(Function() File.ReadAllText(log).Contains("Started " & name), 30000)
         Finally
             dup2(saved, 1)
             close(saved)
+            File.Delete(log)
         End Try
-        Dim said = File.ReadAllText(log)
-        File.Delete(log)
-        Return said.Contains("Started " & name)
     End Function
 
     ''' <summary>Shows the launcher's main window as its default instance and lets it settle.</summary>
