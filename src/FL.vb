@@ -28,6 +28,6 @@ Public Class FL
     End Sub
 
     Private Sub BHide_Click(sender As Object, e As EventArgs) Handles BHide.Click
-        Me.Hide()
+        Me.WindowState = FormWindowState.Minimized
     End Sub
 End Class

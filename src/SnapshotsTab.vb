@@ -17,7 +17,7 @@ Public Class SnapshotsTab
         End If
     End Sub
     Private Sub BHide_Click(sender As Object, e As EventArgs) Handles BHide.Click
-        Me.Hide()
+        Me.WindowState = FormWindowState.Minimized
     End Sub
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         If Form2.offlinemode = "false" Then

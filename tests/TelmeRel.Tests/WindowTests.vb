@@ -13,14 +13,14 @@ Public Class WindowTests
     End Sub
 
     <Test>
-    Public Sub SnapshotsTitleBar_Drags_Maximises_Hides_AndCloses()
+    Public Sub SnapshotsTitleBar_Drags_Maximises_Minimises_AndCloses()
         Start().Button8.PerformClick()
         Dim window = Forms.SnapshotsTab
         CheckTitleBar(window, window.TitlebarThing, window.BMax, window.BHide, window.BHome)
     End Sub
 
     <Test>
-    Public Sub ProductListTitleBar_Drags_Maximises_Hides_AndCloses()
+    Public Sub ProductListTitleBar_Drags_Maximises_Minimises_AndCloses()
         Start().Button7.PerformClick()
         Dim window = Forms.FL
         CheckTitleBar(window, window.TitlebarThing, window.BMax, window.BHide, window.BHome)
@@ -36,8 +36,8 @@ Public Class WindowTests
         Raise(max, "OnClick", EventArgs.Empty)
         Assert.That(Settled(Function() window.Size = Screen.FromControl(window).WorkingArea.Size))
         Raise(hide, "OnClick", EventArgs.Empty)
-        Assert.That(window.Visible, [Is].False)
-        window.Show()
+        Assert.That(Settled(Function() window.WindowState = FormWindowState.Minimized))
+        Assert.That(window.Visible)
         Raise(close, "OnClick", EventArgs.Empty)
         Assert.That(window.IsDisposed)
     End Sub
