@@ -21,10 +21,16 @@ Public Class SnapshotsTab
     End Sub
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         If Form2.offlinemode = "false" Then
+            Try
+                My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot.exe", "QualeVexsnapshot.exe.new", "", "", False, 100000, True)
+            Catch ex As Net.WebException
+                MsgBox("Unable to download QualeVexsnapshot.exe: " + ex.Message)
+                Exit Sub
+            End Try
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot.exe") Then
                 My.Computer.FileSystem.DeleteFile("QualeVexsnapshot.exe")
             End If
-            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot.exe", "QualeVexsnapshot.exe")
+            My.Computer.FileSystem.MoveFile("QualeVexsnapshot.exe.new", "QualeVexsnapshot.exe")
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot.exe") Then
                 Process.Start("QualeVexsnapshot.exe")
             Else
@@ -37,10 +43,16 @@ Public Class SnapshotsTab
 
     Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
         If Form2.offlinemode = "false" Then
+            Try
+                My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot2.exe", "QualeVexsnapshot2.exe.new", "", "", False, 100000, True)
+            Catch ex As Net.WebException
+                MsgBox("Unable to download QualeVexsnapshot2.exe: " + ex.Message)
+                Exit Sub
+            End Try
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot2.exe") Then
                 My.Computer.FileSystem.DeleteFile("QualeVexsnapshot2.exe")
             End If
-            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot2.exe", "QualeVexsnapshot2.exe")
+            My.Computer.FileSystem.MoveFile("QualeVexsnapshot2.exe.new", "QualeVexsnapshot2.exe")
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot2.exe") Then
                 Process.Start("QualeVexsnapshot2.exe")
             Else
@@ -53,10 +65,16 @@ Public Class SnapshotsTab
 
     Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
         If Form2.offlinemode = "false" Then
+            Try
+                My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot3.exe", "QualeVexsnapshot3.exe.new", "", "", False, 100000, True)
+            Catch ex As Net.WebException
+                MsgBox("Unable to download QualeVexsnapshot3.exe: " + ex.Message)
+                Exit Sub
+            End Try
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot3.exe") Then
                 My.Computer.FileSystem.DeleteFile("QualeVexsnapshot3.exe")
             End If
-            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "store/QualeVexsnapshot3.exe", "QualeVexsnapshot3.exe")
+            My.Computer.FileSystem.MoveFile("QualeVexsnapshot3.exe.new", "QualeVexsnapshot3.exe")
             If My.Computer.FileSystem.FileExists("QualeVexsnapshot3.exe") Then
                 Process.Start("QualeVexsnapshot3.exe")
             Else

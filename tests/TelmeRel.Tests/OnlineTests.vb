@@ -1,6 +1,8 @@
 ''' <summary>The jobs that need the update server, against one that the test serves on 127.0.0.1.</summary>
 Public Class OnlineTests
     Inherits LauncherTest
+    ''' <summary>A server address on this machine where nothing listens.</summary>
+    Private Const Unreachable As String = "http://127.0.0.1:1/"
 
     <SetUp>
     Public Sub ServeTheUpdates()
@@ -75,12 +77,19 @@ Public Class OnlineTests
     End Sub
 
     <Test>
-    Public Sub Snapshots_EachLabelDownloadsAndStartsItsSnapshot()
+    Public Sub Snapshots_EachLabelDownloadsAndStartsItsSnapshot_AndKeepsItWhenTheDownloadFails()
         Start().Button8.PerformClick()
         Dim snapshots = Forms.SnapshotsTab
         File.WriteAllText("QualeVexsnapshot.exe", "old")
-        For Each pair In {(snapshots.Label1, "QualeVexsnapshot.exe"), (snapshots.Label2, "QualeVexsnapshot2.exe"), (snapshots.Label3, "QualeVexsnapshot3.exe")}
+        Dim labels = {(snapshots.Label1, "QualeVexsnapshot.exe"), (snapshots.Label2, "QualeVexsnapshot2.exe"), (snapshots.Label3, "QualeVexsnapshot3.exe")}
+        For Each pair In labels
             Assert.That(Started(pair.Item2, Sub() Raise(pair.Item1, "OnClick", EventArgs.Empty)), pair.Item2)
+            Assert.That(File.ReadAllBytes(pair.Item2), [Is].EqualTo(Served("store/" & pair.Item2)))
+        Next
+        Settings("DownloadServer") = Unreachable
+        For Each pair In labels
+            Raise(pair.Item1, "OnClick", EventArgs.Empty)
+            Assert.That(Said.Last(), Does.StartWith("Unable to download " & pair.Item2))
             Assert.That(File.ReadAllBytes(pair.Item2), [Is].EqualTo(Served("store/" & pair.Item2)))
         Next
     End Sub
