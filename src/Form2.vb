@@ -70,15 +70,19 @@ Public Class Form2
                                 If My.Computer.FileSystem.FileExists("Updater.exe") Then
                                     Process.Start("Updater.exe")
                                 Else
-                                    My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "Updater.exe", "Updater.exe")
-                                    If File.Exists("Updater.exe") = True Then
-                                        Process.Start("Updater.exe")
-                                    Else
+                                    Try
                                         My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "Updater.exe", "Updater.exe")
-                                    End If
-                                    Dim title2 As String = "Done! Updated to" + titteormeganeans + "!"
-                                    MsgBox(title2)
-                                    Me.Close()
+                                        If File.Exists("Updater.exe") = True Then
+                                            Process.Start("Updater.exe")
+                                        Else
+                                            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "Updater.exe", "Updater.exe")
+                                        End If
+                                        Dim title2 As String = "Done! Updated to" + titteormeganeans + "!"
+                                        MsgBox(title2)
+                                        Me.Close()
+                                    Catch ex As WebException
+                                        MsgBox("Unable to Update: " + ex.Message)
+                                    End Try
                                 End If
                             End If
                     End Select
@@ -137,7 +141,11 @@ Public Class Form2
         If File.Exists("QualeVex.exe") = True Then
             Process.Start("QualeVex.exe")
         ElseIf offlinemode = "false" Then
-            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "QualeVex.exe", "QualeVex.exe")
+            Try
+                My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "QualeVex.exe", "QualeVex.exe")
+            Catch ex As WebException
+                MsgBox("Unable to download QualeVex: " + ex.Message)
+            End Try
         Else
             MsgBox("You have Offlinemode enabled and you don't have QualeVex downloaded and is unable to download!")
         End If
@@ -153,7 +161,13 @@ Public Class Form2
             End If
             If offlinemode = "false" Then
                 Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "Version.txt")
-                Dim response As HttpWebResponse = request.GetResponse
+                Dim response As HttpWebResponse
+                Try
+                    response = request.GetResponse
+                Catch ex As WebException
+                    MsgBox("Unable to Update: " + ex.Message)
+                    Exit Sub
+                End Try
                 Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
                 Dim charles As String = sr.ReadToEnd()
                 sr.Close()
@@ -164,11 +178,17 @@ Public Class Form2
                         If charles.Contains(titsinechartle) Then
                             MsgBox("You're uptodate!")
                         Else
+                            Try
+                                My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "QualeVex.exe", "QualeVex.exe.new", "", "", False, 100000, True)
+                            Catch ex As WebException
+                                MsgBox("Unable to Update: " + ex.Message)
+                                Exit Sub
+                            End Try
                             My.Computer.FileSystem.DeleteFile("QualeVex.exe")
                             If (My.Computer.FileSystem.FileExists("version.txt")) Then
                                 My.Computer.FileSystem.DeleteFile("version.txt")
                             End If
-                            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "QualeVex.exe", "QualeVex.exe")
+                            My.Computer.FileSystem.MoveFile("QualeVex.exe.new", "QualeVex.exe")
                             MsgBox("your QualeVex has been updated To the latest version!")
                             LVerNot.Visible = False
                         End If
@@ -207,7 +227,13 @@ Public Class Form2
         End If
         If offlinemode = "false" Then
             Dim krajisec As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "LauncherVersion.txt")
-            Dim charlres As HttpWebResponse = krajisec.GetResponse
+            Dim charlres As HttpWebResponse
+            Try
+                charlres = krajisec.GetResponse
+            Catch ex As WebException
+                MsgBox("Unable to Update: " + ex.Message)
+                Exit Sub
+            End Try
             Dim titteormegane As StreamReader = New StreamReader(charlres.GetResponseStream())
             Dim titteormeganeans As String = titteormegane.ReadToEnd()
             titteormegane.Close()
@@ -219,10 +245,16 @@ Public Class Form2
                     If titteormeganeans.Contains(Lversion) Then
                         MsgBox("Your Launcher is on it's LatestVersion!")
                     Else
+                        Try
+                            My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "Updater.exe", "Updater.exe.new", "", "", False, 100000, True)
+                        Catch ex As WebException
+                            MsgBox("Unable to Update: " + ex.Message)
+                            Exit Sub
+                        End Try
                         If (My.Computer.FileSystem.FileExists("Updater.exe")) Then
                             My.Computer.FileSystem.DeleteFile("Updater.exe")
                         End If
-                        My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "Updater.exe", "Updater.exe")
+                        My.Computer.FileSystem.MoveFile("Updater.exe.new", "Updater.exe")
                         If File.Exists("Updater.exe") = True Then
                             Process.Start("Updater.exe")
                         Else

@@ -21,7 +21,15 @@ Public Class OnlineTests
     End Sub
 
     <Test>
-    Public Sub Start_WithAnOlderLauncher_DownloadsAndStartsTheUpdater_AndCloses()
+    Public Sub Start_WithAnOlderLauncher_DownloadsAndStartsTheUpdater_AndCloses_OrSaysWhyItCannot()
+        Dim reachable = Settings("DownloadServer")
+        Settings("DownloadServer") = Unreachable
+        File.WriteAllText("LauncherVersion.txt", "0.0.9")
+        Assert.That(Start().Visible)
+        Assert.That(Said.Last(), Does.StartWith("Unable to Update: "))
+        Forms.Form2.Close()
+        Said.Clear()
+        Settings("DownloadServer") = reachable
         File.WriteAllText("LauncherVersion.txt", "0.0.9")
         Dim main = Forms.Form2
         Assert.That(Started("Updater.exe", Sub() main.Show()))
@@ -31,12 +39,20 @@ Public Class OnlineTests
     End Sub
 
     <Test>
-    Public Sub UpdateLauncher_SaysLatest_OrStartsTheNewUpdaterAndCloses()
+    Public Sub UpdateLauncher_SaysLatest_OrStartsTheNewUpdaterAndCloses_OrSaysWhyItCannot()
         Dim main = Start()
         main.Button6.PerformClick()
         Assert.That(Said.Last(), [Is].EqualTo("Your Launcher is on it's LatestVersion!"))
         Serve("LauncherVersion.txt", "0.2.0")
         File.WriteAllText("Updater.exe", "old")
+        Dim reachable = Settings("DownloadServer")
+        For Each server In {"UpdateServer", "DownloadServer"}
+            Settings(server) = Unreachable
+            main.Button6.PerformClick()
+            Assert.That(Said.Last(), Does.StartWith("Unable to Update: "), server)
+            Assert.That(File.ReadAllText("Updater.exe"), [Is].EqualTo("old"))
+            Settings(server) = reachable
+        Next
         Assert.That(Started("Updater.exe", Sub() main.Button6.PerformClick()))
         Assert.That(File.ReadAllBytes("Updater.exe"), [Is].EqualTo(Served("Updater.exe")))
         Assert.That(main.IsDisposed)
@@ -53,15 +69,20 @@ Public Class OnlineTests
     End Sub
 
     <Test>
-    Public Sub Play_DownloadsTheMissingGame_ThenStartsIt()
+    Public Sub Play_DownloadsTheMissingGame_ThenStartsIt_OrSaysWhyItCannot()
         Dim main = Start()
+        Dim reachable = Settings("DownloadServer")
+        Settings("DownloadServer") = Unreachable
+        main.Button1.PerformClick()
+        Assert.That(Said.Last(), Does.StartWith("Unable to download QualeVex: "))
+        Settings("DownloadServer") = reachable
         main.Button1.PerformClick()
         Assert.That(File.ReadAllBytes("QualeVex.exe"), [Is].EqualTo(Served("QualeVex.exe")))
         Assert.That(Started("QualeVex.exe", Sub() main.Button1.PerformClick()))
     End Sub
 
     <Test>
-    Public Sub UpdateQualeVex_SaysUpToDate_OrReplacesAnOlderGame()
+    Public Sub UpdateQualeVex_SaysUpToDate_OrReplacesAnOlderGame_OrKeepsItWhenItCannot()
         File.WriteAllText("QualeVex.exe", "old")
         File.WriteAllText("version.txt", "1.0")
         Dim main = Start()
@@ -74,6 +95,14 @@ Public Class OnlineTests
         Assert.That(File.ReadAllBytes("QualeVex.exe"), [Is].EqualTo(Served("QualeVex.exe")))
         Assert.That(File.Exists("version.txt"), [Is].False)
         Assert.That(main.LVerNot.Visible, [Is].False)
+        File.WriteAllText("version.txt", "0.9")
+        For Each server In {"DownloadServer", "UpdateServer"}
+            Settings(server) = Unreachable
+            main.Button4.PerformClick()
+            Assert.That(Said.Last(), Does.StartWith("Unable to Update: "), server)
+            Assert.That(File.ReadAllBytes("QualeVex.exe"), [Is].EqualTo(Served("QualeVex.exe")))
+            Assert.That(File.ReadAllText("version.txt"), [Is].EqualTo("0.9"))
+        Next
     End Sub
 
     <Test>
