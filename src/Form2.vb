@@ -63,7 +63,7 @@ Public Class Form2
                         Case ""
 
                         Case Else
-                            If titteormeganeans.Contains(Lversion) Then
+                            If titteormeganeans.Trim() = Lversion.Trim() Then
                             Else
                                 Dim title As String = "There Is a new update for the Launcher (" + titteormeganeans + " is out NOW!! )"
                                 MsgBox(title)
@@ -76,6 +76,7 @@ Public Class Form2
                                             Process.Start("Updater.exe")
                                         Else
                                             My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "Updater.exe", "Updater.exe")
+                                            Process.Start("Updater.exe")
                                         End If
                                         Dim title2 As String = "Done! Updated to" + titteormeganeans + "!"
                                         MsgBox(title2)
@@ -108,7 +109,7 @@ Public Class Form2
                 Case ""
 
                 Case Else
-                    If charles.Contains(titsinechartle) Then
+                    If charles.Trim() = titsinechartle.Trim() Then
                         If My.Computer.FileSystem.FileExists("QualeVex.exe") Then
                             LVerNot.Visible = False
                         End If
@@ -175,7 +176,7 @@ Public Class Form2
                     Case ""
 
                     Case Else
-                        If charles.Contains(titsinechartle) Then
+                        If charles.Trim() = titsinechartle.Trim() Then
                             MsgBox("You're uptodate!")
                         Else
                             Try
@@ -242,7 +243,7 @@ Public Class Form2
                 Case ""
 
                 Case Else
-                    If titteormeganeans.Contains(Lversion) Then
+                    If titteormeganeans.Trim() = Lversion.Trim() Then
                         MsgBox("Your Launcher is on it's LatestVersion!")
                     Else
                         Try
