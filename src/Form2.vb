@@ -36,37 +36,37 @@ Public Class Form2
                 RichTextBox1.Text = RichTextBox1.Text + "can't load due to Offlinemode"
             End If
         Catch ex As Exception
-            Dim title As String = "No Intenet connection has been made because: 'YOUARENOTCONNECTEDTOAINTERNETCONNECTION' Launcher launching in offline mode ERRORCODE: 0x0001e"
-            MsgBox(title)
+            Dim message As String = "No Intenet connection has been made because: 'YOUARENOTCONNECTEDTOAINTERNETCONNECTION' Launcher launching in offline mode ERRORCODE: 0x0001e"
+            MsgBox(message)
             offlinemode = "true"
         End Try
 
-        Dim Lversion As String
+        Dim launcherVersion As String
         If offlinemode = "true" Then
         Else
             If (My.Computer.FileSystem.FileExists("LauncherVersion.txt")) Then
-                Dim reader12 As New System.IO.StreamReader("LauncherVersion.txt")
-                Lversion = reader12.ReadToEnd()
-                reader12.Close()
+                Dim reader As New System.IO.StreamReader("LauncherVersion.txt")
+                launcherVersion = reader.ReadToEnd()
+                reader.Close()
             End If
             If My.Computer.FileSystem.FileExists("noautoupdates") Then
             Else
                 If offlinemode = "false" Then
                     'Launcher Updater
-                    Dim krajisec As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "LauncherVersion.txt")
-                    Dim charlres As HttpWebResponse = krajisec.GetResponse
-                    Dim titteormegane As StreamReader = New StreamReader(charlres.GetResponseStream())
-                    Dim titteormeganeans As String = titteormegane.ReadToEnd()
-                    titteormegane.Close()
+                    Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "LauncherVersion.txt")
+                    Dim response As HttpWebResponse = request.GetResponse
+                    Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+                    Dim latestLauncherVersion As String = sr.ReadToEnd()
+                    sr.Close()
 
-                    Select Case Lversion
+                    Select Case launcherVersion
                         Case ""
 
                         Case Else
-                            If titteormeganeans.Trim() = Lversion.Trim() Then
+                            If latestLauncherVersion.Trim() = launcherVersion.Trim() Then
                             Else
-                                Dim title As String = "There Is a new update for the Launcher (" + titteormeganeans + " is out NOW!! )"
-                                MsgBox(title)
+                                Dim message As String = "There Is a new update for the Launcher (" + latestLauncherVersion + " is out NOW!! )"
+                                MsgBox(message)
                                 If My.Computer.FileSystem.FileExists("Updater.exe") Then
                                     Process.Start("Updater.exe")
                                 Else
@@ -78,8 +78,8 @@ Public Class Form2
                                             My.Computer.Network.DownloadFile(My.Settings.DownloadServer + "Updater.exe", "Updater.exe")
                                             Process.Start("Updater.exe")
                                         End If
-                                        Dim title2 As String = "Done! Updated to" + titteormeganeans + "!"
-                                        MsgBox(title2)
+                                        Dim doneMessage As String = "Done! Updated to" + latestLauncherVersion + "!"
+                                        MsgBox(doneMessage)
                                         Me.Close()
                                     Catch ex As WebException
                                         MsgBox("Unable to Update: " + ex.Message)
@@ -92,24 +92,24 @@ Public Class Form2
         End If
         If offlinemode = "false" Then
             'Updater
-            Dim titsinechartle As String = "none"
+            Dim gameVersion As String = "none"
             If (My.Computer.FileSystem.FileExists("QualeVex.exe")) Then
                 If (My.Computer.FileSystem.FileExists("version.txt")) Then
-                    Dim uwu As New System.IO.StreamReader("version.txt")
-                    titsinechartle = uwu.ReadToEnd()
-                    uwu.Close()
+                    Dim reader As New System.IO.StreamReader("version.txt")
+                    gameVersion = reader.ReadToEnd()
+                    reader.Close()
                 End If
             End If
             Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "Version.txt")
             Dim response As HttpWebResponse = request.GetResponse
             Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-            Dim charles As String = sr.ReadToEnd()
+            Dim latestVersion As String = sr.ReadToEnd()
             sr.Close()
-            Select Case titsinechartle
+            Select Case gameVersion
                 Case ""
 
                 Case Else
-                    If charles.Trim() = titsinechartle.Trim() Then
+                    If latestVersion.Trim() = gameVersion.Trim() Then
                         If My.Computer.FileSystem.FileExists("QualeVex.exe") Then
                             LVerNot.Visible = False
                         End If
@@ -120,17 +120,17 @@ Public Class Form2
                     End If
             End Select
         End If
-        Dim writerV12 As New System.IO.StreamWriter("LauncherVersion.txt", False)
-        writerV12.Write(Application.ProductVersion)
-        writerV12.Close()
+        Dim writer As New System.IO.StreamWriter("LauncherVersion.txt", False)
+        writer.Write(Application.ProductVersion)
+        writer.Close()
         path = TBGamePath.Text
         'Checking User.ini FileUse
         If My.Computer.FileSystem.FileExists("user.ini") Then
-            Dim reader13 As New System.IO.StreamReader("user.ini")
+            Dim reader As New System.IO.StreamReader("user.ini")
             Dim UserText As String
-            UserText = reader13.ReadToEnd()
+            UserText = reader.ReadToEnd()
             TBUser.Text = UserText
-            reader13.Close()
+            reader.Close()
             UserName = TBUser.Text.Replace("[User]" + TEnter.Text + "user=", "").Trim
             TBUser.Text = UserName
         End If
@@ -154,11 +154,11 @@ Public Class Form2
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         If (My.Computer.FileSystem.FileExists("QualeVex.exe")) Then
-            Dim titsinechartle As String = "none"
+            Dim gameVersion As String = "none"
             If (My.Computer.FileSystem.FileExists("version.txt")) Then
-                Dim uwu As New System.IO.StreamReader("version.txt")
-                titsinechartle = uwu.ReadToEnd()
-                uwu.Close()
+                Dim reader As New System.IO.StreamReader("version.txt")
+                gameVersion = reader.ReadToEnd()
+                reader.Close()
             End If
             If offlinemode = "false" Then
                 Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "Version.txt")
@@ -170,13 +170,13 @@ Public Class Form2
                     Exit Sub
                 End Try
                 Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
-                Dim charles As String = sr.ReadToEnd()
+                Dim latestVersion As String = sr.ReadToEnd()
                 sr.Close()
-                Select Case titsinechartle
+                Select Case gameVersion
                     Case ""
 
                     Case Else
-                        If charles.Trim() = titsinechartle.Trim() Then
+                        If latestVersion.Trim() = gameVersion.Trim() Then
                             MsgBox("You're uptodate!")
                         Else
                             Try
@@ -220,30 +220,30 @@ Public Class Form2
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        Dim Lversion As String
+        Dim launcherVersion As String
         If (My.Computer.FileSystem.FileExists("LauncherVersion.txt")) Then
-            Dim reader14 As New System.IO.StreamReader("LauncherVersion.txt")
-            Lversion = reader14.ReadToEnd()
-            reader14.Close()
+            Dim reader As New System.IO.StreamReader("LauncherVersion.txt")
+            launcherVersion = reader.ReadToEnd()
+            reader.Close()
         End If
         If offlinemode = "false" Then
-            Dim krajisec As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "LauncherVersion.txt")
-            Dim charlres As HttpWebResponse
+            Dim request As HttpWebRequest = WebRequest.Create(My.Settings.UpdateServer + "LauncherVersion.txt")
+            Dim response As HttpWebResponse
             Try
-                charlres = krajisec.GetResponse
+                response = request.GetResponse
             Catch ex As WebException
                 MsgBox("Unable to Update: " + ex.Message)
                 Exit Sub
             End Try
-            Dim titteormegane As StreamReader = New StreamReader(charlres.GetResponseStream())
-            Dim titteormeganeans As String = titteormegane.ReadToEnd()
-            titteormegane.Close()
+            Dim sr As StreamReader = New StreamReader(response.GetResponseStream())
+            Dim latestLauncherVersion As String = sr.ReadToEnd()
+            sr.Close()
 
-            Select Case Lversion
+            Select Case launcherVersion
                 Case ""
 
                 Case Else
-                    If titteormeganeans.Trim() = Lversion.Trim() Then
+                    If latestLauncherVersion.Trim() = launcherVersion.Trim() Then
                         MsgBox("Your Launcher is on it's LatestVersion!")
                     Else
                         Try
