@@ -1,8 +1,6 @@
 Imports System.Net
 Imports System.IO
 Imports CefSharp
-Imports File = System.IO.File
-Imports System.IO.Compression
 Imports CefSharp.WinForms
 Public Class Form2
     Dim path As String
@@ -11,13 +9,12 @@ Public Class Form2
     Dim goldcode As String
     Public goldp As Integer
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim h As String = path
         Dim writer As New System.IO.StreamWriter("user.ini", False)
         writer.Write("[User]" + TEnter.Text + "user=" + TBUser.Text)
         writer.Close()
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         If My.Computer.FileSystem.FileExists("Gold.flg") = True Then
             goldp = 1
             Label6.Visible = True
@@ -204,7 +201,7 @@ Public Class Form2
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Skins.Close()
-        browserr.Dispose()
+        browser.Dispose()
         Close()
     End Sub
     Private Sub WorkshopOpen()
@@ -340,18 +337,18 @@ Public Class Form2
         Skins.Size = Panel5.Size
         WorkshopOpen()
     End Sub
-    'Brauser
-    Private WithEvents browserr As ChromiumWebBrowser
+    'Browser
+    Private WithEvents browser As ChromiumWebBrowser
 
     Public Sub New()
         InitializeComponent()
-        Dim settingtwo = New CefSharp.WinForms.CefSettings()
+        Dim cefSettings = New CefSharp.WinForms.CefSettings()
         If Form3.Visible = True Then
         Else
-            Cef.Initialize(settingtwo)
+            Cef.Initialize(cefSettings)
         End If
-        browserr = New ChromiumWebBrowser("https://launcher.example/qualevex")
-        BrowserWeb.Controls.Add(browserr)
+        browser = New ChromiumWebBrowser("https://launcher.example/qualevex")
+        BrowserWeb.Controls.Add(browser)
     End Sub
 
     Private Sub Button8_Click_1(sender As Object, e As EventArgs) Handles Button8.Click
