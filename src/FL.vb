@@ -4,14 +4,14 @@ Public Class FL
     End Sub
 
     Dim loc As Point
-    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles TitlebarThing.MouseDown
+    Private Sub TitlebarThing_MouseDown(sender As Object, e As MouseEventArgs) Handles TitlebarThing.MouseDown
         If e.Button = MouseButtons.Left Then
             ' The drag anchor is the press point within the title bar.
             loc = e.Location
         End If
     End Sub
 
-    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles TitlebarThing.MouseMove
+    Private Sub TitlebarThing_MouseMove(sender As Object, e As MouseEventArgs) Handles TitlebarThing.MouseMove
         If e.Button = MouseButtons.Left Then
             ' Mouse offsets are relative to the title bar, which moves with the form, so adding
             ' the offset from the press point keeps that point under the cursor.

@@ -3,11 +3,11 @@ Public Class SnapshotsTab
     Private Sub BHome_Click(sender As Object, e As EventArgs) Handles BHome.Click, BHome.Click
         Me.Close()
     End Sub
-    Private Sub Panel1_MouseDown(sender As Object, e As MouseEventArgs) Handles TitlebarThing.MouseDown
+    Private Sub TitlebarThing_MouseDown(sender As Object, e As MouseEventArgs) Handles TitlebarThing.MouseDown
         If e.Button = MouseButtons.Left Then loc = e.Location
     End Sub
-    Private Sub Panel1_MouseMove(sender As Object, e As MouseEventArgs) Handles TitlebarThing.MouseMove
-        If e.Button = MouseButtons.Left Then Me.Location += (e.Location) - loc
+    Private Sub TitlebarThing_MouseMove(sender As Object, e As MouseEventArgs) Handles TitlebarThing.MouseMove
+        If e.Button = MouseButtons.Left Then Me.Location += e.Location - loc
     End Sub
     Private Sub BMax_Click(sender As Object, e As EventArgs) Handles BMax.Click
         If Me.WindowState = FormWindowState.Normal Then
