@@ -91,6 +91,6 @@ Public Class Form3
     End Sub
 
     Private Sub Button5_Click(sender As Object, e As EventArgs)
-        Form2.offlinemode = CStr(False)
+        Form2.offlinemode = "False"
     End Sub
 End Class
